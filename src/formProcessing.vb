@@ -1,0 +1,3 @@
+Public Class formProcessing
+
+End Class
