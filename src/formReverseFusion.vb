@@ -6,10 +6,9 @@ Public Class formReverseFusion
 
         Dim Targets As String = txtTargets.Text
         Dim TargetList As String()
-        ' ControlChars.NewLine is passed where a Char is expected, so only its first character
-        ' separates lines. The rest of each line break stays on the next entry, which is why every
-        ' lookup below uses Target.Trim.
-        TargetList = Targets.Split(ControlChars.NewLine)
+        ' Lines are split on LF, so both LF and CRLF line breaks separate targets. A CR left at the
+        ' end of a line is removed by the Target.Trim of every lookup below.
+        TargetList = Targets.Split(ControlChars.Lf)
 
         ' Create a list to store the results
         Dim finalList As New List(Of ReverseNormalFusionResult)

@@ -103,9 +103,10 @@ Public Class Fusions
                     Continue For
                 End If
                 Dim rp As Persona
-                ' When no same-arcana result exists, the exception only skips this pair.
+                ' The pair's level, as the forward calculator computes it. When no same-arcana
+                ' result exists, the exception only skips this pair.
                 Try
-                    rp = frmMain.Personas.GetPersonaBySameArcanaAndMaxLevel(p1, p2, p.Level)
+                    rp = frmMain.Personas.GetPersonaBySameArcanaAndMaxLevel(p1, p2, CInt(Math.Floor((p1.Level + p2.Level) / 2)) + 1)
                 Catch ex As Personas.NoPersonaFoundException
                     Continue For
                 End Try
