@@ -133,6 +133,7 @@ Public Class formPersona
                 End If
             Next
 
+            formProcessing.Hide()
             MsgBox(error_string)
 
             Return
