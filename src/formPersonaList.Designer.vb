@@ -322,9 +322,9 @@ Partial Class formPersonaList
         '
         Me.cmbPhysical.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPhysical.FormattingEnabled = True
-        Me.cmbPhysical.Location = New System.Drawing.Point(170, 20)
+        Me.cmbPhysical.Location = New System.Drawing.Point(178, 20)
         Me.cmbPhysical.Name = "cmbPhysical"
-        Me.cmbPhysical.Size = New System.Drawing.Size(85, 24)
+        Me.cmbPhysical.Size = New System.Drawing.Size(78, 24)
         Me.cmbPhysical.TabIndex = 22
         '
         'chkFire
@@ -351,9 +351,9 @@ Partial Class formPersonaList
         '
         Me.cmbFire.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbFire.FormattingEnabled = True
-        Me.cmbFire.Location = New System.Drawing.Point(170, 48)
+        Me.cmbFire.Location = New System.Drawing.Point(178, 48)
         Me.cmbFire.Name = "cmbFire"
-        Me.cmbFire.Size = New System.Drawing.Size(85, 24)
+        Me.cmbFire.Size = New System.Drawing.Size(78, 24)
         Me.cmbFire.TabIndex = 25
         '
         'chkIce
@@ -380,9 +380,9 @@ Partial Class formPersonaList
         '
         Me.cmbIce.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbIce.FormattingEnabled = True
-        Me.cmbIce.Location = New System.Drawing.Point(170, 76)
+        Me.cmbIce.Location = New System.Drawing.Point(178, 76)
         Me.cmbIce.Name = "cmbIce"
-        Me.cmbIce.Size = New System.Drawing.Size(85, 24)
+        Me.cmbIce.Size = New System.Drawing.Size(78, 24)
         Me.cmbIce.TabIndex = 28
         '
         'chkElectricity
@@ -409,9 +409,9 @@ Partial Class formPersonaList
         '
         Me.cmbElectricity.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbElectricity.FormattingEnabled = True
-        Me.cmbElectricity.Location = New System.Drawing.Point(170, 104)
+        Me.cmbElectricity.Location = New System.Drawing.Point(178, 104)
         Me.cmbElectricity.Name = "cmbElectricity"
-        Me.cmbElectricity.Size = New System.Drawing.Size(85, 24)
+        Me.cmbElectricity.Size = New System.Drawing.Size(78, 24)
         Me.cmbElectricity.TabIndex = 31
         '
         'chkWind
@@ -438,9 +438,9 @@ Partial Class formPersonaList
         '
         Me.cmbWind.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbWind.FormattingEnabled = True
-        Me.cmbWind.Location = New System.Drawing.Point(170, 132)
+        Me.cmbWind.Location = New System.Drawing.Point(178, 132)
         Me.cmbWind.Name = "cmbWind"
-        Me.cmbWind.Size = New System.Drawing.Size(85, 24)
+        Me.cmbWind.Size = New System.Drawing.Size(78, 24)
         Me.cmbWind.TabIndex = 34
         '
         'chkLight
@@ -467,9 +467,9 @@ Partial Class formPersonaList
         '
         Me.cmbLight.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbLight.FormattingEnabled = True
-        Me.cmbLight.Location = New System.Drawing.Point(170, 160)
+        Me.cmbLight.Location = New System.Drawing.Point(178, 160)
         Me.cmbLight.Name = "cmbLight"
-        Me.cmbLight.Size = New System.Drawing.Size(85, 24)
+        Me.cmbLight.Size = New System.Drawing.Size(78, 24)
         Me.cmbLight.TabIndex = 37
         '
         'chkDark
@@ -496,9 +496,9 @@ Partial Class formPersonaList
         '
         Me.cmbDark.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDark.FormattingEnabled = True
-        Me.cmbDark.Location = New System.Drawing.Point(170, 188)
+        Me.cmbDark.Location = New System.Drawing.Point(178, 188)
         Me.cmbDark.Name = "cmbDark"
-        Me.cmbDark.Size = New System.Drawing.Size(85, 24)
+        Me.cmbDark.Size = New System.Drawing.Size(78, 24)
         Me.cmbDark.TabIndex = 40
         '
         'GroupBox3

@@ -1,8 +1,16 @@
 Public Class MainFormTests
     <Fact>
-    Public Sub ButtonsOpenTheirWindows()
-        Dim forms = Combiner.My.MyProject.Forms
-        forms.frmMain.Show()
-        Assert.Equal(26, forms.frmMain.Personas.GetAllPersonas().Count)
+    Public Sub StartLoadsTheDataAndEachButtonOpensItsWindow()
+        Dim f = Forms()
+        Assert.Equal(26, f.frmMain.Personas.GetAllPersonas().Count)
+        Assert.NotNull(f.frmMain.Skills.FindSkillByName("Agi", Nothing))
+        Assert.Equal(Arcana.Death, f.frmMain.Fusions.GetNormalFusionResult(Arcana.Fool, Arcana.Magician))
+
+        f.frmMain.btnSearchPersonas.PerformClick()
+        Assert.True(f.formPersonaList.Visible)
+        f.frmMain.Button2.PerformClick()
+        Assert.True(f.formFusion.Visible)
+        f.frmMain.Button3.PerformClick()
+        Assert.True(f.formReverseFusion.Visible)
     End Sub
 End Class
