@@ -33,6 +33,10 @@ Public Class formFusion
                 Else
                     ' Normal fusion
                     NewPersona = frmMain.Personas.GetPersonaByArcanaAndMinLevel(frmMain.Fusions.GetNormalFusionResult(Persona1.Arcana, Persona2.Arcana), CInt(Math.Floor((Persona1.Level + Persona2.Level) / 2)) + 1)
+                    If NewPersona Is Nothing Then
+                        MsgBox("Sorry, but no result for this fusion exists.  (perhaps no higher-level personas exist?)")
+                        Exit Sub
+                    End If
                 End If
             End If
 
@@ -122,17 +126,19 @@ Public Class formFusion
                     Exit Sub
                 End If
 
+                ' The levels typed for the three personas decide the order and the result level.
+                Dim Level1 As Integer = CInt(txtLevel1.Text), Level2 As Integer = CInt(txtLevel2.Text), Level3 As Integer = CInt(txtLevel3.Text)
                 Dim maxLevel As Integer, numOfMaxes As Integer, tmpPersona1 As Persona = Nothing, tmpPersona2 As Persona = Nothing, tmpPersona3 As Persona = Nothing
 
-                maxLevel = Math.Max(Math.Max(Persona1.Level, Persona2.Level), Persona3.Level)
+                maxLevel = Math.Max(Math.Max(Level1, Level2), Level3)
                 numOfMaxes = 0
-                If Persona1.Level = maxLevel Then
+                If Level1 = maxLevel Then
                     numOfMaxes += 1
                 End If
-                If Persona2.Level = maxLevel Then
+                If Level2 = maxLevel Then
                     numOfMaxes += 1
                 End If
-                If Persona3.Level = maxLevel Then
+                If Level3 = maxLevel Then
                     numOfMaxes += 1
                 End If
 
@@ -164,7 +170,7 @@ Public Class formFusion
                 ElseIf numOfMaxes = 2 Then
                     ' With exactly two at the maximum level, equal levels here can only mean these
                     ' two are the maxima, so the other persona is always fused in the first step.
-                    If Persona1.Level = Persona2.Level Then
+                    If Level1 = Level2 Then
                         ' First and second persona are same level
                         ' Put third one in the middle
                         If Convert.ToInt16(Persona1.Arcana) = Math.Min(Convert.ToInt16(Persona1.Arcana), Convert.ToInt16(Persona2.Arcana)) Then
@@ -176,7 +182,7 @@ Public Class formFusion
                             tmpPersona1 = Persona1
                             tmpPersona2 = Persona3
                         End If
-                    ElseIf Persona1.Level = Persona3.Level Then
+                    ElseIf Level1 = Level3 Then
                         ' First and third persona are same level
                         ' Put second one in the middle
                         If Convert.ToInt16(Persona1.Arcana) = Math.Min(Convert.ToInt16(Persona1.Arcana), Convert.ToInt16(Persona3.Arcana)) Then
@@ -188,7 +194,7 @@ Public Class formFusion
                             tmpPersona1 = Persona1
                             tmpPersona2 = Persona2
                         End If
-                    ElseIf Persona2.Level = Persona3.Level Then
+                    ElseIf Level2 = Level3 Then
                         ' Second and third persona are same level
                         ' Put first one in the middle
                         If Convert.ToInt16(Persona2.Arcana) = Math.Min(Convert.ToInt16(Persona2.Arcana), Convert.ToInt16(Persona3.Arcana)) Then
@@ -204,17 +210,17 @@ Public Class formFusion
                 Else
                     ' Only one persona is at the maximum here, so exactly one of these three
                     ' blocks runs.
-                    If Persona1.Level = maxLevel Then
+                    If Level1 = maxLevel Then
                         tmpPersona3 = Persona1
                         tmpPersona1 = Persona2
                         tmpPersona2 = Persona3
                     End If
-                    If Persona2.Level = maxLevel Then
+                    If Level2 = maxLevel Then
                         tmpPersona3 = Persona2
                         tmpPersona1 = Persona1
                         tmpPersona2 = Persona3
                     End If
-                    If Persona3.Level = maxLevel Then
+                    If Level3 = maxLevel Then
                         tmpPersona3 = Persona3
                         tmpPersona1 = Persona1
                         tmpPersona2 = Persona2
@@ -244,10 +250,14 @@ Public Class formFusion
                 End Try
 
                 ' Find correct resulting level
-                NewPersonaLevel = Math.Floor((tmpPersona1.Level + tmpPersona2.Level + tmpPersona3.Level) / 3) + 5
+                NewPersonaLevel = Math.Floor((Level1 + Level2 + Level3) / 3) + 5
 
                 ' Get resulting persona
                 NewPersona = frmMain.Personas.GetPersonaByArcanaAndMinLevel(FinalArcanaResult, NewPersonaLevel)
+                If NewPersona Is Nothing Then
+                    MsgBox("Sorry, but no result for this fusion exists.  (perhaps no higher-level personas exist?)")
+                    Exit Sub
+                End If
                 lblResultValue.Text = NewPersona.Name
                 formPersona.bsPersona.DataSource = NewPersona
                 formPersona.Show()

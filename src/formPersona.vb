@@ -120,14 +120,15 @@ Public Class formPersona
             'Build the error text
             Dim error_string As String
             error_string = "The persona [" + Me.lblResultName.Text + "] requires a special fusion involving more than three persona." + vbCrLf + vbCrLf + "This program doesn't support triangle (or higher) reverse fusions (special or not)." + vbCrLf + vbCrLf + "To create this persona, fuse "
-            ' This joins the special fusion names with ", " and ends with "." so three names A, B,
-            ' C read "A, B, C.".
-            For i = 0 To specialFusion.Count - 1
-                error_string += specialFusion(i)
-                If i = specialFusion.Count - 1 Then
+            ' This joins the names of the recipe of three or more (special first, else unique) with
+            ' ", " and ends with "." so three names A, B, C read "A, B, C.".
+            Dim recipe = If(specialFusion.Count > 2, specialFusion, uniqueFusion)
+            For i = 0 To recipe.Count - 1
+                error_string += recipe(i)
+                If i = recipe.Count - 1 Then
                     'Line break
                     error_string += "." + vbCrLf + vbCrLf
-                ElseIf i <> specialFusion.Count - 1 Then
+                ElseIf i <> recipe.Count - 1 Then
                     'Nothing special
                     error_string += ", "
                 End If

@@ -66,14 +66,15 @@ Public Class formReverseFusion
                     "This program doesn't support triangle (or higher) reverse fusions (special or not)." & vbCrLf & vbCrLf & _
                     "To create this persona, fuse "
 
-                    ' Joins the names with commas and ends with a period. For example, three names
-                    ' A, B, C give "A, B, C.".
-                    For i As Integer = 0 To specialFusion.Count - 1
-                        msgString = msgString & specialFusion(i)
+                    ' Joins the names of the recipe of three or more (special first, else unique) with
+                    ' commas and ends with a period. For example, three names A, B, C give "A, B, C.".
+                    Dim recipe As List(Of String) = If(specialFusion.Count > 2, specialFusion, uniqueFusion)
+                    For i As Integer = 0 To recipe.Count - 1
+                        msgString = msgString & recipe(i)
 
-                        If i = specialFusion.Count - 1 Then
+                        If i = recipe.Count - 1 Then
                             msgString = msgString & "." & vbCrLf & vbCrLf
-                        ElseIf (Not i = specialFusion.Count - 1) Then
+                        ElseIf (Not i = recipe.Count - 1) Then
                             msgString = msgString & ", "
                         End If
                     Next

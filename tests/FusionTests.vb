@@ -10,15 +10,16 @@ Public Class FusionTests
         Return f.formFusion.lblResultValue.Text
     End Function
 
-    Private Function TriangleFuse(ByVal name1 As String, ByVal name2 As String, ByVal name3 As String) As String
+    Private Function TriangleFuse(ByVal name1 As String, ByVal name2 As String, ByVal name3 As String, Optional ByVal levels As Integer() = Nothing) As String
         Dim f = Forms()
+        If levels Is Nothing Then levels = {P(name1).Level, P(name2).Level, P(name3).Level}
         f.formFusion.Show()
         f.formFusion.cmbTrianglePersona1.SelectedItem = P(name1)
         f.formFusion.cmbTrianglePersona2.SelectedItem = P(name2)
         f.formFusion.cmbTrianglePersona3.SelectedItem = P(name3)
-        f.formFusion.txtLevel1.Text = P(name1).Level.ToString
-        f.formFusion.txtLevel2.Text = P(name2).Level.ToString
-        f.formFusion.txtLevel3.Text = P(name3).Level.ToString
+        f.formFusion.txtLevel1.Text = levels(0).ToString
+        f.formFusion.txtLevel2.Text = levels(1).ToString
+        f.formFusion.txtLevel3.Text = levels(2).ToString
         f.formFusion.Button3.PerformClick()
         Assert.Same(f.formPersona.bsPersona.DataSource, P(f.formFusion.lblResultValue.Text))
         Return f.formFusion.lblResultValue.Text
@@ -56,6 +57,9 @@ Public Class FusionTests
         ' Jack Frost alone is highest: Izanagi + Jack-o'-Lantern give Death, Death + Magician
         ' gives Fool, and level Floor(11 / 3) + 5 = 8 gives Obariyon.
         Assert.Equal("Obariyon", TriangleFuse("Jack Frost", "Izanagi", "Jack-o'-Lantern"))
+        ' The typed levels decide: Izanagi at 30 joins last, Okuninushi + Jack Frost give Justice,
+        ' Justice + Fool gives Emperor, and level Floor(48 / 3) + 5 = 21 gives King Frost.
+        Assert.Equal("King Frost", TriangleFuse("Izanagi", "Okuninushi", "Jack Frost", {30, 10, 8}))
     End Sub
 
     <Fact>
@@ -93,5 +97,7 @@ Public Class FusionTests
         Assert.Null(personas.GetSpecialFusion(P("Angel"), P("Archangel"), P("Power")))
         ' Three names out of Black Frost's four-name recipe are not enough.
         Assert.Null(personas.GetSpecialFusion(P("Jack Frost"), P("King Frost"), P("Legion")))
+        ' A name not in the data is passed over.
+        Assert.True(personas.ListContainsSpecialFusions(New List(Of String) From {"Nobody", "Shiva"}))
     End Sub
 End Class

@@ -49,6 +49,8 @@ Public Class SearchTests
         Dim personas = Forms().frmMain.Personas
         Dim filter = Unset()
         Assert.Equal(26, personas.FindPersonas(filter).Count)
+        filter.Name = Nothing
+        Assert.Equal(26, personas.FindPersonas(filter).Count)
         filter.MinLevel = 14 : filter.MaxLevel = 16
         Assert.Equal("Obariyon, Oberon, Principality", Names(personas.FindPersonas(filter)))
         filter = Unset() : filter.Arcana = Arcana.Death : filter.Magic = 19

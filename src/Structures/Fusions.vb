@@ -9,15 +9,15 @@ Public Class Fusions
     ''' file propagates out of the constructor.
     ''' </summary>
     Private Sub LoadDatabase(ByVal fusionFilename As String, ByVal triangleFusionFilename As String)
-        Dim fusion As System.IO.Stream = System.IO.File.OpenRead(fusionFilename)
-        Dim serializer As New XmlSerializer(GetType(FusionResultsDB))
-        m_db = serializer.Deserialize(fusion)
-        fusion.Close()
+        Using fusion As System.IO.Stream = System.IO.File.OpenRead(fusionFilename)
+            Dim serializer As New XmlSerializer(GetType(FusionResultsDB))
+            m_db = serializer.Deserialize(fusion)
+        End Using
 
-        Dim triangle As System.IO.Stream = System.IO.File.OpenRead(triangleFusionFilename)
-        Dim triangle_serializer As New XmlSerializer(GetType(TriangleFusionResultsDB))
-        m_triangle_db = triangle_serializer.Deserialize(triangle)
-        triangle.Close()
+        Using triangle As System.IO.Stream = System.IO.File.OpenRead(triangleFusionFilename)
+            Dim triangle_serializer As New XmlSerializer(GetType(TriangleFusionResultsDB))
+            m_triangle_db = triangle_serializer.Deserialize(triangle)
+        End Using
     End Sub
 
     Public Sub New(ByVal fusionFilename As String, ByVal triangleFusionFilename As String)

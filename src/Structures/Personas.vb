@@ -12,13 +12,12 @@ Public Class Personas
     Private m_db As PersonasDB
     Private Sub LoadDatabase(ByVal filename As String)
 
-        Dim fs As System.IO.Stream = System.IO.File.OpenRead(filename)
-        Dim serializer As New XmlSerializer(GetType(PersonasDB))
+        Using fs As System.IO.Stream = System.IO.File.OpenRead(filename)
+            Dim serializer As New XmlSerializer(GetType(PersonasDB))
 
-        ' The whole database is replaced by what the XML file holds.
-        m_db = DirectCast(serializer.Deserialize(fs), PersonasDB)
-
-        fs.Close()
+            ' The whole database is replaced by what the XML file holds.
+            m_db = DirectCast(serializer.Deserialize(fs), PersonasDB)
+        End Using
 
     End Sub
 
@@ -157,7 +156,7 @@ Public Class Personas
         For Each p As Persona In m_db.Personas
             ' An empty or Nothing name means no name filter. Otherwise any case-insensitive
             ' substring matches, for example "ara" finds "Arahabaki".
-            If filter.Name <> "" And p.Name.ToUpper.IndexOf(filter.Name.ToUpper) = -1 Then Continue For
+            If filter.Name <> "" AndAlso p.Name.ToUpper.IndexOf(filter.Name.ToUpper) = -1 Then Continue For
             ' -1 marks an unset bound. Stat values act as minimums, and the level range is
             ' inclusive.
             If filter.MinLevel <> -1 And p.Level < filter.MinLevel Then Continue For
@@ -231,12 +230,12 @@ Public Class Personas
 
     ''' <summary>
     ''' Each name is looked up with GetPersonaByName, which returns Nothing for a name not in the
-    ''' database.
+    ''' database; such a name is skipped.
     ''' </summary>
     Public Function ListContainsSpecialFusions(ByVal lst As List(Of String)) As Boolean
         For Each str As String In lst
             Dim p As Persona = GetPersonaByName(str)
-            If p.SpecialFusion.Count <> 0 Or p.UniqueFusion.Count <> 0 Then Return True
+            If p IsNot Nothing AndAlso (p.SpecialFusion.Count <> 0 Or p.UniqueFusion.Count <> 0) Then Return True
         Next
 
         Return False

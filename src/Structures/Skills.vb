@@ -12,10 +12,10 @@ Public Class Skills
     ''' returns Object, and the assignment relies on implicit conversion to SkillsDB.
     ''' </summary>
     Private Sub LoadDatabase(ByVal filename As String)
-        Dim f As System.IO.Stream = System.IO.File.OpenRead(filename)
-        Dim serializer As New XmlSerializer(GetType(SkillsDB))
-        m_db = serializer.Deserialize(f)
-        f.Close()
+        Using f As System.IO.Stream = System.IO.File.OpenRead(filename)
+            Dim serializer As New XmlSerializer(GetType(SkillsDB))
+            m_db = serializer.Deserialize(f)
+        End Using
     End Sub
 
     Public Sub New(ByVal filename As String)
