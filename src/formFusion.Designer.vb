@@ -39,7 +39,7 @@ Partial Class formFusion
         Me.txtLevel1 = New System.Windows.Forms.TextBox
         Me.cmbTrianglePersona3 = New System.Windows.Forms.ComboBox
         Me.lblTrianglePersona3 = New System.Windows.Forms.Label
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.btnTriangleFuse = New System.Windows.Forms.Button
         Me.cmbTrianglePersona2 = New System.Windows.Forms.ComboBox
         Me.cmbTrianglePersona1 = New System.Windows.Forms.ComboBox
         Me.lblTrianglePersona2 = New System.Windows.Forms.Label
@@ -142,7 +142,7 @@ Partial Class formFusion
         Me.GroupBox3.Controls.Add(Me.txtLevel1)
         Me.GroupBox3.Controls.Add(Me.cmbTrianglePersona3)
         Me.GroupBox3.Controls.Add(Me.lblTrianglePersona3)
-        Me.GroupBox3.Controls.Add(Me.Button3)
+        Me.GroupBox3.Controls.Add(Me.btnTriangleFuse)
         Me.GroupBox3.Controls.Add(Me.cmbTrianglePersona2)
         Me.GroupBox3.Controls.Add(Me.cmbTrianglePersona1)
         Me.GroupBox3.Controls.Add(Me.lblTrianglePersona2)
@@ -225,14 +225,14 @@ Partial Class formFusion
         Me.lblTrianglePersona3.TabIndex = 10
         Me.lblTrianglePersona3.Text = "Third Persona:"
         '
-        'Button3
+        'btnTriangleFuse
         '
-        Me.Button3.Location = New System.Drawing.Point(156, 108)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(104, 31)
-        Me.Button3.TabIndex = 9
-        Me.Button3.Text = "Fuse!"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnTriangleFuse.Location = New System.Drawing.Point(156, 108)
+        Me.btnTriangleFuse.Name = "btnTriangleFuse"
+        Me.btnTriangleFuse.Size = New System.Drawing.Size(104, 31)
+        Me.btnTriangleFuse.TabIndex = 9
+        Me.btnTriangleFuse.Text = "Fuse!"
+        Me.btnTriangleFuse.UseVisualStyleBackColor = True
         '
         'cmbTrianglePersona2
         '
@@ -324,7 +324,7 @@ Partial Class formFusion
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents cmbTrianglePersona3 As System.Windows.Forms.ComboBox
     Friend WithEvents lblTrianglePersona3 As System.Windows.Forms.Label
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnTriangleFuse As System.Windows.Forms.Button
     Friend WithEvents cmbTrianglePersona2 As System.Windows.Forms.ComboBox
     Friend WithEvents cmbTrianglePersona1 As System.Windows.Forms.ComboBox
     Friend WithEvents lblTrianglePersona2 As System.Windows.Forms.Label

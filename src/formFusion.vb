@@ -76,7 +76,7 @@ Public Class formFusion
         End With
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnTriangleFuse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTriangleFuse.Click
         If cmbTrianglePersona1.SelectedItem Is Nothing Or cmbTrianglePersona2.SelectedItem Is Nothing Or cmbTrianglePersona3.SelectedItem Is Nothing Then
             MsgBox("Please select a valid first, second, and third persona.")
             Exit Sub
@@ -149,16 +149,16 @@ Public Class formFusion
                 If numOfMaxes = 3 Then
                     ' All three personas are maxes
                     ' Find the lowest arcana
-                    Dim maxArcana As Integer
-                    ' Despite its name, maxArcana holds the smallest underlying arcana value. If
-                    ' two personas share it, the first one tested below is chosen.
-                    maxArcana = Math.Min(Math.Min(Convert.ToInt16(Persona1.Arcana), Convert.ToInt16(Persona2.Arcana)), Convert.ToInt16(Persona3.Arcana))
+                    Dim minArcana As Integer
+                    ' If two personas share the smallest arcana value, the first one tested below
+                    ' is chosen.
+                    minArcana = Math.Min(Math.Min(Convert.ToInt16(Persona1.Arcana), Convert.ToInt16(Persona2.Arcana)), Convert.ToInt16(Persona3.Arcana))
 
-                    If Convert.ToInt16(Persona1.Arcana) = maxArcana Then
+                    If Convert.ToInt16(Persona1.Arcana) = minArcana Then
                         tmpPersona3 = Persona1
                         tmpPersona1 = Persona2
                         tmpPersona2 = Persona3
-                    ElseIf Convert.ToInt16(Persona2.Arcana) = maxArcana Then
+                    ElseIf Convert.ToInt16(Persona2.Arcana) = minArcana Then
                         tmpPersona3 = Persona2
                         tmpPersona1 = Persona1
                         tmpPersona2 = Persona3

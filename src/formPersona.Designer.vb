@@ -63,7 +63,7 @@ Partial Class formPersona
         Me.llblResultSkill3 = New System.Windows.Forms.LinkLabel
         Me.llblResultSkill2 = New System.Windows.Forms.LinkLabel
         Me.llblResultSkill1 = New System.Windows.Forms.LinkLabel
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.btnHowDoIMakeThis = New System.Windows.Forms.Button
         Me.lblResultArcana = New System.Windows.Forms.Label
         Me.lblResultName = New System.Windows.Forms.Label
         Me.Panel2.SuspendLayout()
@@ -82,7 +82,7 @@ Partial Class formPersona
         Me.Panel2.Controls.Add(Me.GroupBox3)
         Me.Panel2.Controls.Add(Me.GroupBox2)
         Me.Panel2.Controls.Add(Me.GroupBox1)
-        Me.Panel2.Controls.Add(Me.Button2)
+        Me.Panel2.Controls.Add(Me.btnHowDoIMakeThis)
         Me.Panel2.Controls.Add(Me.lblResultArcana)
         Me.Panel2.Controls.Add(Me.lblResultName)
         Me.Panel2.Location = New System.Drawing.Point(12, 12)
@@ -537,14 +537,14 @@ Partial Class formPersona
         Me.llblResultSkill1.TabStop = True
         Me.llblResultSkill1.Text = "n/a"
         '
-        'Button2
+        'btnHowDoIMakeThis
         '
-        Me.Button2.Location = New System.Drawing.Point(84, 457)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(164, 31)
-        Me.Button2.TabIndex = 26
-        Me.Button2.Text = "How do I make this?"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnHowDoIMakeThis.Location = New System.Drawing.Point(84, 457)
+        Me.btnHowDoIMakeThis.Name = "btnHowDoIMakeThis"
+        Me.btnHowDoIMakeThis.Size = New System.Drawing.Size(164, 31)
+        Me.btnHowDoIMakeThis.TabIndex = 26
+        Me.btnHowDoIMakeThis.Text = "How do I make this?"
+        Me.btnHowDoIMakeThis.UseVisualStyleBackColor = True
         '
         'lblResultArcana
         '
@@ -627,7 +627,7 @@ Partial Class formPersona
     Friend WithEvents llblResultSkill3 As System.Windows.Forms.LinkLabel
     Friend WithEvents llblResultSkill2 As System.Windows.Forms.LinkLabel
     Friend WithEvents llblResultSkill1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnHowDoIMakeThis As System.Windows.Forms.Button
     Friend WithEvents lblResultArcana As System.Windows.Forms.Label
     Friend WithEvents lblResultName As System.Windows.Forms.Label
     Friend WithEvents bsPersona As System.Windows.Forms.BindingSource

@@ -80,7 +80,7 @@ Public Class formPersona
     End Sub
 
     'Displays how you make this Persona
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnHowDoIMakeThis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHowDoIMakeThis.Click
         'Show the processing form
         formProcessing.Show()
         ' Refresh makes the processing window paint now, because the search below runs on the UI

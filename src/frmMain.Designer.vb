@@ -23,8 +23,8 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.btnSearchPersonas = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.btnFusionCalculator = New System.Windows.Forms.Button
+        Me.btnReverseFusionCalculator = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
@@ -38,25 +38,25 @@ Partial Class frmMain
         Me.btnSearchPersonas.Text = "Search Personas"
         Me.btnSearchPersonas.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnFusionCalculator
         '
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(15, 77)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(250, 50)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = "Fusion Calculator"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnFusionCalculator.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnFusionCalculator.Location = New System.Drawing.Point(15, 77)
+        Me.btnFusionCalculator.Name = "btnFusionCalculator"
+        Me.btnFusionCalculator.Size = New System.Drawing.Size(250, 50)
+        Me.btnFusionCalculator.TabIndex = 4
+        Me.btnFusionCalculator.Text = "Fusion Calculator"
+        Me.btnFusionCalculator.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnReverseFusionCalculator
         '
-        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.Location = New System.Drawing.Point(14, 142)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(250, 50)
-        Me.Button3.TabIndex = 5
-        Me.Button3.Text = "Reverse Fusion Calculator"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnReverseFusionCalculator.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnReverseFusionCalculator.Location = New System.Drawing.Point(14, 142)
+        Me.btnReverseFusionCalculator.Name = "btnReverseFusionCalculator"
+        Me.btnReverseFusionCalculator.Size = New System.Drawing.Size(250, 50)
+        Me.btnReverseFusionCalculator.TabIndex = 5
+        Me.btnReverseFusionCalculator.Text = "Reverse Fusion Calculator"
+        Me.btnReverseFusionCalculator.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -74,8 +74,8 @@ Partial Class frmMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(272, 273)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btnReverseFusionCalculator)
+        Me.Controls.Add(Me.btnFusionCalculator)
         Me.Controls.Add(Me.btnSearchPersonas)
         Me.Name = "frmMain"
         Me.Text = "Persona 4 Utility"
@@ -83,8 +83,8 @@ Partial Class frmMain
 
     End Sub
     Friend WithEvents btnSearchPersonas As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnFusionCalculator As System.Windows.Forms.Button
+    Friend WithEvents btnReverseFusionCalculator As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
 
 End Class

@@ -3,7 +3,7 @@ Option Strict On
 Public Class frmMain
 
     ''' <summary>
-    ''' Returns Nothing until Form1_Load has run, and so do Skills and Fusions. Read them only after
+    ''' Returns Nothing until frmMain_Load has run, and so do Skills and Fusions. Read them only after
     ''' the main form has loaded.
     ''' </summary>
     Public ReadOnly Property Personas() As Combiner.Structures.Personas
@@ -32,21 +32,21 @@ Public Class frmMain
     ''' Data loads once, when the main form first loads. If one constructor throws, the lines after
     ''' it never run and their fields stay Nothing.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         m_personas = New Structures.Personas("personas.xml")
         m_skills = New Structures.Skills("skills.xml")
         m_fusions = New Structures.Fusions("fusions.xml", "fusions2.xml")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchPersonas.Click
+    Private Sub btnSearchPersonas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchPersonas.Click
         formPersonaList.Show()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnFusionCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFusionCalculator.Click
         formFusion.Show()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnReverseFusionCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReverseFusionCalculator.Click
         formReverseFusion.Show()
     End Sub
 End Class

@@ -20,7 +20,7 @@ Public Class FusionTests
         f.formFusion.txtLevel1.Text = levels(0).ToString
         f.formFusion.txtLevel2.Text = levels(1).ToString
         f.formFusion.txtLevel3.Text = levels(2).ToString
-        f.formFusion.Button3.PerformClick()
+        f.formFusion.btnTriangleFuse.PerformClick()
         Assert.Same(f.formPersona.bsPersona.DataSource, P(f.formFusion.lblResultValue.Text))
         Return f.formFusion.lblResultValue.Text
     End Function

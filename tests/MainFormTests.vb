@@ -8,9 +8,9 @@ Public Class MainFormTests
 
         f.frmMain.btnSearchPersonas.PerformClick()
         Assert.True(f.formPersonaList.Visible)
-        f.frmMain.Button2.PerformClick()
+        f.frmMain.btnFusionCalculator.PerformClick()
         Assert.True(f.formFusion.Visible)
-        f.frmMain.Button3.PerformClick()
+        f.frmMain.btnReverseFusionCalculator.PerformClick()
         Assert.True(f.formReverseFusion.Visible)
     End Sub
 End Class

@@ -41,7 +41,7 @@ Public Class ReverseFusionTests
         Dim f = Forms()
         f.formPersona.bsPersona.DataSource = P("Shiva")
         f.formPersona.Show()
-        f.formPersona.Button2.PerformClick()
+        f.formPersona.btnHowDoIMakeThis.PerformClick()
         Assert.True(f.formReverseFusion.Visible)
         Assert.False(f.formProcessing.Visible)
         Assert.Equal("Shiva", f.formReverseFusion.txtTargets.Text.Trim)

@@ -101,19 +101,19 @@ Public Class Personas
     End Class
 
     ''' <summary>
-    ''' Despite its name, this method returns the lowest level strictly above maxLevel, leaving out
-    ''' the three named personas and any with a recipe.
+    ''' Returns the lowest level strictly above minLevel, leaving out the three named personas and
+    ''' any with a recipe.
     ''' </summary>
-    Public Function GetPersonaBySameArcanaAndMinLevel(ByRef p1 As Persona, ByRef p2 As Persona, ByRef p3 As Persona, ByVal maxLevel As Integer) As Persona
+    Public Function GetPersonaBySameArcanaAndMinLevel(ByRef p1 As Persona, ByRef p2 As Persona, ByRef p3 As Persona, ByVal minLevel As Integer) As Persona
         Dim minP As Persona = Nothing
         For Each p As Persona In m_db.Personas
-            If p.Arcana = p1.Arcana And p.Level > maxLevel And p.Name <> p1.Name And p.Name <> p2.Name And p.Name <> p3.Name _
+            If p.Arcana = p1.Arcana And p.Level > minLevel And p.Name <> p1.Name And p.Name <> p2.Name And p.Name <> p3.Name _
                 And p.SpecialFusion.Count = 0 And p.UniqueFusion.Count = 0 Then
                 If minP Is Nothing Then minP = p
                 If p.Level < minP.Level Then minP = p
             End If
         Next
-        If minP Is Nothing Then Throw New NoPersonaFoundException("GetPersonaBySameArcanaAndMaxLevel: No candidates found.")
+        If minP Is Nothing Then Throw New NoPersonaFoundException("GetPersonaBySameArcanaAndMinLevel: No candidates found.")
         Return minP
     End Function
 
