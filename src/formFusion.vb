@@ -18,7 +18,6 @@ Public Class formFusion
             ' arcana rules decide.
             If Not NewPersona Is Nothing AndAlso Not NewPersona.Name = "" Then
                 ' Special fusion!
-                NewPersona = NewPersona
             Else
                 If Persona1.Arcana = Persona2.Arcana Then
                     ' Same-arcana fusion
@@ -152,13 +151,13 @@ Public Class formFusion
                     Dim minArcana As Integer
                     ' If two personas share the smallest arcana value, the first one tested below
                     ' is chosen.
-                    minArcana = Math.Min(Math.Min(Convert.ToInt16(Persona1.Arcana), Convert.ToInt16(Persona2.Arcana)), Convert.ToInt16(Persona3.Arcana))
+                    minArcana = Math.Min(Math.Min(Persona1.Arcana, Persona2.Arcana), Persona3.Arcana)
 
-                    If Convert.ToInt16(Persona1.Arcana) = minArcana Then
+                    If Persona1.Arcana = minArcana Then
                         tmpPersona3 = Persona1
                         tmpPersona1 = Persona2
                         tmpPersona2 = Persona3
-                    ElseIf Convert.ToInt16(Persona2.Arcana) = minArcana Then
+                    ElseIf Persona2.Arcana = minArcana Then
                         tmpPersona3 = Persona2
                         tmpPersona1 = Persona1
                         tmpPersona2 = Persona3
@@ -173,7 +172,7 @@ Public Class formFusion
                     If Level1 = Level2 Then
                         ' First and second persona are same level
                         ' Put third one in the middle
-                        If Convert.ToInt16(Persona1.Arcana) = Math.Min(Convert.ToInt16(Persona1.Arcana), Convert.ToInt16(Persona2.Arcana)) Then
+                        If Persona1.Arcana = Math.Min(Persona1.Arcana, Persona2.Arcana) Then
                             tmpPersona3 = Persona1
                             tmpPersona1 = Persona2
                             tmpPersona2 = Persona3
@@ -185,7 +184,7 @@ Public Class formFusion
                     ElseIf Level1 = Level3 Then
                         ' First and third persona are same level
                         ' Put second one in the middle
-                        If Convert.ToInt16(Persona1.Arcana) = Math.Min(Convert.ToInt16(Persona1.Arcana), Convert.ToInt16(Persona3.Arcana)) Then
+                        If Persona1.Arcana = Math.Min(Persona1.Arcana, Persona3.Arcana) Then
                             tmpPersona3 = Persona1
                             tmpPersona1 = Persona2
                             tmpPersona2 = Persona3
@@ -197,7 +196,7 @@ Public Class formFusion
                     ElseIf Level2 = Level3 Then
                         ' Second and third persona are same level
                         ' Put first one in the middle
-                        If Convert.ToInt16(Persona2.Arcana) = Math.Min(Convert.ToInt16(Persona2.Arcana), Convert.ToInt16(Persona3.Arcana)) Then
+                        If Persona2.Arcana = Math.Min(Persona2.Arcana, Persona3.Arcana) Then
                             tmpPersona3 = Persona2
                             tmpPersona1 = Persona1
                             tmpPersona2 = Persona3

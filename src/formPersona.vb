@@ -22,10 +22,8 @@ Public Class formPersona
             'Temp variable to hold skill
             Dim skill = frmMain.Skills.FindSkillByName(lbl.Text.Substring(0, lbl.Text.IndexOf("(") - 1), skillType)
 
-            ' skillType is set by the lookup, but the skill itself may still be Nothing, so each
-            ' cast is guarded and Fill receives Nothing in that case.
             If skillType Is GetType(AlmightySkill) Then
-                formAlmightySkill.Fill(If(skill Is Nothing, Nothing, CType(skill, AlmightySkill)))
+                formAlmightySkill.Fill(CType(skill, AlmightySkill))
                 formAlmightySkill.Show()
                 ' The skill window is left-aligned with this window and placed 20 pixels below its
                 ' bottom edge.
@@ -33,31 +31,31 @@ Public Class formPersona
             End If
 
             If skillType Is GetType(AilmentSkill) Then
-                formAilmentSkill.Fill(If(skill Is Nothing, Nothing, CType(skill, AilmentSkill)))
+                formAilmentSkill.Fill(CType(skill, AilmentSkill))
                 formAilmentSkill.Show()
                 formAilmentSkill.Location = New Point(Me.Location.X, Me.Location.Y + Me.Height + 20)
             End If
 
             If skillType Is GetType(ElementalSkill) Then
-                formElementalSkill.Fill(If(skill Is Nothing, Nothing, CType(skill, ElementalSkill)))
+                formElementalSkill.Fill(CType(skill, ElementalSkill))
                 formElementalSkill.Show()
                 formElementalSkill.Location = New Point(Me.Location.X, Me.Location.Y + Me.Height + 20)
             End If
 
             If skillType Is GetType(LightDarkSkill) Then
-                formLightDarkSkill.Fill(If(skill Is Nothing, Nothing, CType(skill, LightDarkSkill)))
+                formLightDarkSkill.Fill(CType(skill, LightDarkSkill))
                 formLightDarkSkill.Show()
                 formLightDarkSkill.Location = New Point(Me.Location.X, Me.Location.Y + Me.Height + 20)
             End If
 
             If skillType Is GetType(PassiveSkill) Then
-                formPassiveSkill.Fill(If(skill Is Nothing, Nothing, CType(skill, PassiveSkill)))
+                formPassiveSkill.Fill(CType(skill, PassiveSkill))
                 formPassiveSkill.Show()
                 formPassiveSkill.Location = New Point(Me.Location.X, Me.Location.Y + Me.Height + 20)
             End If
 
             If skillType Is GetType(PhysicalSkill) Then
-                formPhysicalSkill.Fill(If(skill Is Nothing, Nothing, CType(skill, PhysicalSkill)))
+                formPhysicalSkill.Fill(CType(skill, PhysicalSkill))
                 formPhysicalSkill.Show()
                 formPhysicalSkill.Location = New Point(Me.Location.X, Me.Location.Y + Me.Height + 20)
             End If
@@ -65,13 +63,13 @@ Public Class formPersona
             ' Recovery and support skills share one window, so only the type check differs between
             ' these two blocks.
             If skillType Is GetType(RecoverySkill) Then
-                formRecoverySupportSkill.Fill(If(skill Is Nothing, Nothing, CType(skill, RecoverySkill)))
+                formRecoverySupportSkill.Fill(CType(skill, RecoverySkill))
                 formRecoverySupportSkill.Show()
                 formRecoverySupportSkill.Location = New Point(Me.Location.X, Me.Location.Y + Me.Height + 20)
             End If
 
             If skillType Is GetType(SupportSkill) Then
-                formRecoverySupportSkill.Fill(If(skill Is Nothing, Nothing, CType(skill, SupportSkill)))
+                formRecoverySupportSkill.Fill(CType(skill, SupportSkill))
                 formRecoverySupportSkill.Show()
                 formRecoverySupportSkill.Location = New Point(Me.Location.X, Me.Location.Y + Me.Height + 20)
             End If

@@ -65,7 +65,6 @@ Public Class Fusions
         Dim ret As New List(Of ReverseNormalFusionResult)
         Dim nextPersona As Persona = frmMain.Personas.GetNextPersonaInArcana(p)
         If nextPersona Is Nothing Then nextPersona = p
-        Dim rets As New List(Of FusionResult)
         For Each fr As FusionResult In m_db.FusionResults
             If fr.Result = p.Arcana Then
                 Dim l1 As List(Of Persona) = frmMain.Personas.GetAllPersonasByArcana(fr.Arcana1)
@@ -76,8 +75,7 @@ Public Class Fusions
                         ' floor(22.5)+1 = 23. The first persona of the result arcana at or above
                         ' that level is the result.
                         Dim rp As Persona = frmMain.Personas.GetPersonaByArcanaAndMinLevel(GetNormalFusionResult(p1.Arcana, p2.Arcana), CInt(Math.Floor((p1.Level + p2.Level) / 2)) + 1)
-                        If rp Is Nothing Then
-                        ElseIf rp.Name = p.Name Then
+                        If rp IsNot Nothing AndAlso rp.Name = p.Name Then
                             Dim r As New ReverseNormalFusionResult()
                             r.Persona1 = p1
                             r.Persona2 = p2
@@ -95,11 +93,10 @@ Public Class Fusions
             End If
         Next
         Dim l As List(Of Persona) = frmMain.Personas.GetAllPersonasByArcana(p.Arcana)
-        Dim lSame As List(Of Persona) = frmMain.Personas.GetAllPersonasByArcana(p.Arcana)
         For Each p1 As Persona In l
-            For Each p2 As Persona In lSame
+            For Each p2 As Persona In l
                 ' A persona cannot be fused with itself.
-                If p1.Name = p2.Name Or p2.Name = p1.Name Then
+                If p1.Name = p2.Name Then
                     Continue For
                 End If
                 Dim rp As Persona
@@ -123,8 +120,6 @@ Public Class Fusions
                 End If
             Next
         Next
-        If rets.Count = 0 Then Return ret
-
         Return ret
     End Function
 

@@ -216,8 +216,7 @@ Public Class Personas
 
             lst.Add(p)
         Next
-        Dim comp As New PersonaCompare
-        lst.Sort(comp)
+        lst.Sort(New PersonaCompare)
         Return lst
     End Function
 
